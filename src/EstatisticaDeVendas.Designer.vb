@@ -18,7 +18,7 @@ Partial Class EstatisticaDeVendas
         Me.TextBox3 = New Telerik.Reporting.TextBox()
         Me.txtVazio = New Telerik.Reporting.TextBox()
         Me.txtQt = New Telerik.Reporting.TextBox()
-        Me.txtVbruto = New Telerik.Reporting.TextBox()
+        Me.txtIva = New Telerik.Reporting.TextBox()
         Me.TextBox9 = New Telerik.Reporting.TextBox()
         Me.TextBox10 = New Telerik.Reporting.TextBox()
         Me.groupFooterSection1 = New Telerik.Reporting.GroupFooterSection()
@@ -120,7 +120,7 @@ Partial Class EstatisticaDeVendas
         'groupHeaderSection
         '
         Me.groupHeaderSection.Height = Telerik.Reporting.Drawing.Unit.Cm(1.2003004550933838!)
-        Me.groupHeaderSection.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox3, Me.txtVazio, Me.txtQt, Me.txtVbruto, Me.TextBox9, Me.TextBox10})
+        Me.groupHeaderSection.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox3, Me.txtVazio, Me.txtQt, Me.txtIva, Me.TextBox9, Me.TextBox10})
         Me.groupHeaderSection.Name = "groupHeaderSection"
         Me.groupHeaderSection.PrintOnEveryPage = true
         Me.groupHeaderSection.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
@@ -159,16 +159,16 @@ Partial Class EstatisticaDeVendas
         Me.txtQt.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.txtQt.Value = "Quantidade"
         '
-        'txtVbruto
+        'txtIva
         '
-        Me.txtVbruto.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.399497032165527!), Telerik.Reporting.Drawing.Unit.Cm(0.0!))
-        Me.txtVbruto.Name = "txtVbruto"
-        Me.txtVbruto.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.2000000476837158!), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791!))
-        Me.txtVbruto.Style.Font.Bold = true
-        Me.txtVbruto.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8!)
-        Me.txtVbruto.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
-        Me.txtVbruto.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtVbruto.Value = "Valor IVA"
+        Me.txtIva.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.399497032165527!), Telerik.Reporting.Drawing.Unit.Cm(0.0!))
+        Me.txtIva.Name = "txtIva"
+        Me.txtIva.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.2000000476837158!), Telerik.Reporting.Drawing.Unit.Cm(0.60000002384185791!))
+        Me.txtIva.Style.Font.Bold = true
+        Me.txtIva.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8!)
+        Me.txtIva.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.txtIva.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.txtIva.Value = "Valor IVA"
         '
         'TextBox9
         '
@@ -521,7 +521,7 @@ Partial Class EstatisticaDeVendas
     Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox6 As Telerik.Reporting.TextBox
-    Friend WithEvents txtVbruto As Telerik.Reporting.TextBox
+    Friend WithEvents txtIva As Telerik.Reporting.TextBox
     Friend WithEvents TextBox9 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox10 As Telerik.Reporting.TextBox
     Friend WithEvents ReportFooterSection1 As Telerik.Reporting.ReportFooterSection
