@@ -12,8 +12,7 @@ Public Partial Class RecebimentosPorModoPagProcesso
         InitializeComponent()
         ' The grand total is summed here rather than by an expression. An empty list gives 0, and
         ' "N" uses the current culture with two decimals, so 10.5 and 4.25 show as 14.75.
-        Dim total As Double = Data.Sum(Function(x) x.Total)
-        txtTotalGeral.Value = total.ToString("N")
+        txtTotalGeral.Value = Data.Sum(Function(x) x.Total).ToString("N")
 
 
         Me.DataSource = Data
